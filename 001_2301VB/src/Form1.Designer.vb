@@ -24,9 +24,9 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
-        Me.DataSet1 = New _23_01_VB.DataSet1()
+        Me.DataSet1 = New _22_01_VB.DataSet1()
         Me.ClientiBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.ClientiTableAdapter = New _23_01_VB.DataSet1TableAdapters.ClientiTableAdapter()
+        Me.ClientiTableAdapter = New _22_01_VB.DataSet1TableAdapters.ClientiTableAdapter()
         Me.IDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.SocietàDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CognomeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -203,9 +203,9 @@ Partial Class Form1
     End Sub
 
     Friend WithEvents DataGridView1 As DataGridView
-    Friend WithEvents DataSet1 As DataSet1
+    Friend WithEvents DataSet1 As _22_01_VB.DataSet1
     Friend WithEvents ClientiBindingSource As BindingSource
-    Friend WithEvents ClientiTableAdapter As DataSet1TableAdapters.ClientiTableAdapter
+    Friend WithEvents ClientiTableAdapter As _22_01_VB.DataSet1TableAdapters.ClientiTableAdapter
     Friend WithEvents IDDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents SocietàDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents CognomeDataGridViewTextBoxColumn As DataGridViewTextBoxColumn

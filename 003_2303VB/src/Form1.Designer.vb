@@ -24,7 +24,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
-        Me.DataSet1 = New _23_03_VB.DataSet1()
+        Me.DataSet1 = New _22_01_VB.DataSet1()
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.BindingNavigator1 = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
@@ -46,7 +46,7 @@ Partial Class Form1
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.ClientiTableAdapter = New _23_03_VB.DataSet1TableAdapters.ClientiTableAdapter()
+        Me.ClientiTableAdapter = New _22_01_VB.DataSet1TableAdapters.ClientiTableAdapter()
         Me.ClientiBindingSource3 = New System.Windows.Forms.BindingSource(Me.components)
         Me.NewToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.OpenToolStripButton = New System.Windows.Forms.ToolStripButton()
@@ -372,7 +372,7 @@ Partial Class Form1
 
     End Sub
 
-    Friend WithEvents DataSet1 As DataSet1
+    Friend WithEvents DataSet1 As _22_01_VB.DataSet1
     Friend WithEvents BindingSource1 As BindingSource
     Friend WithEvents BindingNavigator1 As BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As ToolStripButton
@@ -394,7 +394,7 @@ Partial Class Form1
     Friend WithEvents Label2 As Label
     Friend WithEvents Label3 As Label
     Friend WithEvents Label4 As Label
-    Friend WithEvents ClientiTableAdapter As DataSet1TableAdapters.ClientiTableAdapter
+    Friend WithEvents ClientiTableAdapter As _22_01_VB.DataSet1TableAdapters.ClientiTableAdapter
     Friend WithEvents ClientiBindingSource3 As BindingSource
     Friend WithEvents NewToolStripButton As ToolStripButton
     Friend WithEvents OpenToolStripButton As ToolStripButton

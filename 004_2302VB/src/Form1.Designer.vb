@@ -43,8 +43,8 @@ Partial Class Form1
         Me.NoteDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.AllegatiDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ClientiBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DataSet1 = New _23_02_VB.DataSet1()
-        Me.ClientiTableAdapter = New _23_02_VB.DataSet1TableAdapters.ClientiTableAdapter()
+        Me.DataSet1 = New _22_01_VB.DataSet1()
+        Me.ClientiTableAdapter = New _22_01_VB.DataSet1TableAdapters.ClientiTableAdapter()
         Me.btnSalva = New System.Windows.Forms.Button()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ClientiBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -214,9 +214,9 @@ Partial Class Form1
     End Sub
 
     Friend WithEvents DataGridView1 As DataGridView
-    Friend WithEvents DataSet1 As DataSet1
+    Friend WithEvents DataSet1 As _22_01_VB.DataSet1
     Friend WithEvents ClientiBindingSource As BindingSource
-    Friend WithEvents ClientiTableAdapter As DataSet1TableAdapters.ClientiTableAdapter
+    Friend WithEvents ClientiTableAdapter As _22_01_VB.DataSet1TableAdapters.ClientiTableAdapter
     Friend WithEvents IDDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents SocietàDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents CognomeDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
