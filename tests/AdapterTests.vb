@@ -39,4 +39,15 @@ Public Class AdapterTests
         Assert.Equal(3, ta.Update(ds.Clienti))
         Assert.Equal({"1 Rossini", "3 Verdi", "4 Neri"}, Db.Righe())
     End Sub
+
+    <Fact>
+    Sub ExtendedRowsFollowTheRelationBothWays()
+        Dim esteso = ds._Clienti___estesi.New_Clienti___estesiRow()
+        esteso.Archivia_come = "Verdi Anna"
+        esteso.ClientiRow = ds.Clienti.FindByID(3)
+        ds._Clienti___estesi.Add_Clienti___estesiRow(esteso)
+        Assert.Equal({esteso}, ds.Clienti.FindByID(3)._GetClienti___estesiRows())
+        Assert.Empty(ds.Clienti.FindByID(1)._GetClienti___estesiRows())
+        Assert.Same(ds.Clienti.FindByID(3), esteso.ClientiRow)
+    End Sub
 End Class
