@@ -1,5 +1,3 @@
-Imports _22_01_VB
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class AdapterTests

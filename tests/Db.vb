@@ -1,5 +1,3 @@
-Imports Mono.Data.Sqlite
-
 ' A fresh Contatti.db made from the shipped schema, in a folder of its own that becomes
 ' the working directory, where the programs' connection string finds it.
 Module Db
