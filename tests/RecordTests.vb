@@ -19,11 +19,10 @@ Public Class RecordTests
         nav.Items(nome).PerformClick()
     End Sub
 
-    ' Types a Cognome and leaves the box, as Mono's Form.Validate does not write it back (see README).
+    ' Types a Cognome and stays in the box.
     Private Sub Scrivi(testo As String)
         f.Controls("TextBox1").Focus()
         f.Controls("TextBox1").Text = testo
-        f.Controls("TextBox2").Focus()
     End Sub
 
     ' Cognome and Città shown, and the navigator's position.
@@ -66,8 +65,6 @@ Public Class RecordTests
     <Fact>
     Sub SaveRefusesANewClientWithoutID()
         Premi("BindingNavigatorAddNewItem")
-        ' Mono's BindingSource stays on the current client after Add (see README): the new record is the last.
-        Premi("BindingNavigatorMoveLastItem")
         Assert.Equal("  4 of 4", Scheda())
         Scrivi("Neri")
         Assert.Throws(Of NoNullAllowedException)(Sub() Premi("SaveToolStripButton"))
