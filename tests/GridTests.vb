@@ -34,8 +34,11 @@ Public Class GridTests
     Sub Salva004WritesEditsAddsAndDeletesAndReloads()
         Using f As New _23_02_VB.Form1()
             f.Show()
-            Dim g = Griglia(f), bs = CType(g.DataSource, BindingSource)
+            Dim g = Griglia(f), bs = CType(g.DataSource, BindingSource), salva = CType(f.Controls("btnSalva"), Button)
+            ' A cell committed, the cursor still on its row when Salva is pressed.
             Scrivi(g, 0, 2, "Rossini")
+            salva.PerformClick()
+            Assert.Equal({"1 Rossini", "2 Bianchi", "3 Verdi"}, Db.Righe())
             ' Row 2 selected and deleted, as Mono's grid does on the Delete key.
             g.CurrentCell = g(0, 1)
             bs.RemoveCurrent()
@@ -44,7 +47,7 @@ Public Class GridTests
             nuovo("ID") = 4
             nuovo("Cognome") = "Neri"
             nuovo.EndEdit()
-            CType(f.Controls("btnSalva"), Button).PerformClick()
+            salva.PerformClick()
             Assert.Equal({"1 Rossini", "3 Verdi", "4 Neri"}, Db.Righe())
             Assert.Equal({"1 Rossini", "3 Verdi", "4 Neri"}, Righe(g))
         End Using

@@ -6,6 +6,8 @@ Public Class Form1
     End Sub
 
     Private Sub btnSalva_Click(sender As Object, e As EventArgs) Handles btnSalva.Click
+        ' Mono's grid leaves a committed cell's row edit pending when the focus moves to the button; end it.
+        Me.ClientiBindingSource.EndEdit()
         ' An exception here skips the reload below, leaving the grid's edits in place.
         Me.ClientiTableAdapter.Update(Me.DataSet1.Clienti)
 
