@@ -6,7 +6,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnSalva_Click(sender As Object, e As EventArgs) Handles btnSalva.Click
-        ' Mono's grid leaves a committed cell's row edit pending when the focus moves to the button; end it.
+        ' The grid keeps the current row's edit pending until the row is left; end it, or Update skips it.
         Me.ClientiBindingSource.EndEdit()
         ' An exception here skips the reload below, leaving the grid's edits in place.
         Me.ClientiTableAdapter.Update(Me.DataSet1.Clienti)
